@@ -1,5 +1,6 @@
 Partial Class SeriesIndexPropertyPage
     Inherits System.Windows.Forms.UserControl
+    Private components As System.ComponentModel.IContainer
 
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

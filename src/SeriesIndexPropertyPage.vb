@@ -7,4 +7,8 @@ Partial Public Class SeriesIndexPropertyPage
     Inherits UserControl
     Implements ESRI.ArcGIS.Framework.IComPropertyPage
 
+    Public Function Activate() As Integer Implements IComPropertyPage.Activate
+        Return Handle.ToInt32
+    End Function
+
 End Class
